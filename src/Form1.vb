@@ -8,8 +8,8 @@ Public Class Form1
 
     Private Sub radbtninch_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radbtninch.CheckedChanged, txtboxLen.TextChanged, radbtnfoot.CheckedChanged, radbtnyard.CheckedChanged
         Dim result As Object
-        Dim l As Integer
-        ' Integer storage rounds Val's result, so "2.5" becomes 2; empty or non-numeric text gives
+        Dim l As Double
+        ' Empty or non-numeric text gives
         ' 0.
         l = Val(txtboxLen.Text)
         If radbtninch.Checked Then

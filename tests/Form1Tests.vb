@@ -18,7 +18,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub EmptyTextNoUnitAndFractions()
+    Public Sub EmptyTextNoUnitFractionsAndLongNumbers()
         Using form As New Form1
             Find(form, "txtboxLen").Text = "254"
             Assert.Equal("", Find(form, "lblShow").Text)
@@ -26,7 +26,9 @@ Public Class Form1Tests
             Find(form, "txtboxLen").Text = ""
             Assert.Equal("等於0英吋", Find(form, "lblShow").Text)
             Find(form, "txtboxLen").Text = "2.5"
-            Assert.Equal("等於0.788英吋", Find(form, "lblShow").Text)
+            Assert.Equal("等於0.985英吋", Find(form, "lblShow").Text)
+            Find(form, "txtboxLen").Text = "99999999999"
+            Assert.Equal("等於39399999999.606英吋", Find(form, "lblShow").Text)
         End Using
     End Sub
 
