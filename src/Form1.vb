@@ -9,8 +9,7 @@ Public Class Form1
     Private Sub radbtninch_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radbtninch.CheckedChanged, txtboxLen.TextChanged, radbtnfoot.CheckedChanged, radbtnyard.CheckedChanged
         Dim result As Object
         Dim l As Double
-        ' Empty or non-numeric text gives
-        ' 0.
+        ' Empty or non-numeric text gives 0.
         l = Val(txtboxLen.Text)
         If radbtninch.Checked Then
             result = "等於" & l * 0.394 & "英吋"
